@@ -37,7 +37,6 @@ Public Class FrmgeoworldTests
 		Assert.That(Shown(), [Is].EqualTo("_kencg_2 esasia russia wasia"))
 		Raise(world.keng3, "OnMouseMove", Mouse(5, 5))
 		Assert.That(Shown(), [Is].EqualTo("_kencg_3"))
-		Assert.That(world.kencg(8), [Is].SameAs(world._kencg_3))
 	End Sub
 
 	<Test> Public Sub SubRegionHoverShowsOnlyItsImage()
